@@ -1,0 +1,12 @@
+Public Class AboutSillyDates
+
+    Private Sub AboutSillyDates_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LabelProductName.Text = My.Application.Info.ProductName
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+    End Sub
+
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+        Me.Close()
+    End Sub
+
+End Class
