@@ -229,6 +229,8 @@ Public Class FormMain
                 End If
             Next
 
+            outputDataGridView.Rows(indexFirst - 1).Selected = True
+
             ToolStripStatusLabel1.Text = "First SillyDate: " & firstDateTime.ToLongDateString()
 
         End If

@@ -86,6 +86,7 @@ Public Class FormMainTests
             Dim due As Date = expected(i, 2)
             Assert.InRange(CType(cells(2).Value, Date), due.AddSeconds(-5), due.AddSeconds(5))
         Next
+        Assert.Equal(6, main.outputDataGridView.SelectedRows.Cast(Of DataGridViewRow).Single().Index)
         Assert.Equal("First SillyDate: " & CType(main.outputDataGridView.Rows(6).Cells(2).Value, Date).ToLongDateString(), main.ToolStripStatusLabel1.Text)
     End Sub
 
