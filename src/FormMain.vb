@@ -240,7 +240,7 @@ Public Class FormMain
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The count must equal cYear, because the calculate handler writes to rows 0 to cYear - 1
         ' without adding any.
-        outputDataGridView.Rows.Add(8)
+        outputDataGridView.Rows.Add(cYear)
 
         'set "focus" cell color to misty rose, which matches with my logo color scheme
         'and more soft to the eyes
