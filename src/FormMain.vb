@@ -107,8 +107,8 @@ Public Class FormMain
 
         If countEntries = 0 Then    'invalid date or no entry
 
-            strError = "No valid date" & Chr(13) & Chr(10) & _
-                       "To calculate SillyDates you should enter at least" & Chr(13) & Chr(10) & _
+            strError = "No valid date" & vbCrLf & _
+                       "To calculate SillyDates you should enter at least" & vbCrLf & _
                        "one valid date in the events table"
             MsgBox(strError)
 
