@@ -185,13 +185,13 @@ Public Class FormMain
             workMatrix(cMonth, 5) = workMatrix(cMonth, 4) * 30.4375 * 24 * 3600
             workMatrix(cYear, 5) = workMatrix(cYear, 4) * 365.25 * 24 * 3600
 
-            'calculate next date for jagged rows (column index 5)
+            'calculate the next SillyDate of each unit (column index 5)
 
-            Dim nextJagDate(cYear) As DateTime
+            Dim nextSillyDate(cYear) As DateTime
 
             For m = 1 To cYear
                 ' The seconds are added to the same timeNow the ages were measured from.
-                nextJagDate(m) = timeNow.AddSeconds(workMatrix(m, 5))
+                nextSillyDate(m) = timeNow.AddSeconds(workMatrix(m, 5))
             Next
 
             Showoutput(True)
@@ -211,7 +211,7 @@ Public Class FormMain
                 ' Output row i - 1 matches matrix row i, since matrix row 0 is unused.
                 outputDataGridView.Rows(i - 1).Cells(0).Value = workMatrix(i, 2)
                 outputDataGridView.Rows(i - 1).Cells(1).Value = units(i)
-                outputDataGridView.Rows(i - 1).Cells(2).Value = nextJagDate(i)
+                outputDataGridView.Rows(i - 1).Cells(2).Value = nextSillyDate(i)
             Next
 
             'clear selected rows from the output table (just for GUI purpose)
@@ -219,12 +219,12 @@ Public Class FormMain
 
             'find the earliest SillyDates date time
             Dim indexFirst As Integer = 1
-            Dim firstDateTime As DateTime = nextJagDate(1)
+            Dim firstDateTime As DateTime = nextSillyDate(1)
 
             For i = 2 To cYear
                 ' A strict comparison keeps the lower unit when two dates are equal.
-                If nextJagDate(i) < firstDateTime Then
-                    firstDateTime = nextJagDate(i)
+                If nextSillyDate(i) < firstDateTime Then
+                    firstDateTime = nextSillyDate(i)
                     indexFirst = i
                 End If
             Next
