@@ -237,7 +237,7 @@ Public Class FormMain
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The count must equal cYear, because the calculate handler writes to rows 0 to cYear - 1
         ' without adding any.
         outputDataGridView.Rows.Add(cYear)
